@@ -1,0 +1,112 @@
+Imports System.Net, System.IO
+Public Class updater
+
+    Private Sub updater_Load(sender As Object, e As EventArgs) Handles Me.Load
+
+
+        'start the delay
+        delayer1.Start()
+    End Sub
+
+    Private Sub delayer_Tick(sender As Object, e As EventArgs) Handles delayer1.Tick
+        'start the check for the updates
+        delayer1.Stop()
+        ' The caller must set trigger.Text to "auto" or "forced" before showing the form. Any
+        ' other text runs no check and leaves the popup open.
+        If trigger.Text = "auto" Then
+
+            CheckForUpdates1()
+
+            Me.Close()
+
+            'start the check for the updates
+        ElseIf trigger.Text = "forced" Then
+
+            CheckForUpdates2()
+
+            Me.Close()
+
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Silent check: it reports nothing when offline or up to date.
+    ''' </summary>
+    Sub CheckForUpdates1()
+
+        If My.Computer.Network.IsAvailable = True Then
+
+            ' Any error in the request or read is ignored, and the popup just closes.
+            Try
+                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/automaticshutdown_updater.txt")
+                Dim response As HttpWebResponse = request.GetResponse()
+                Dim reader1 As New StreamReader(response.GetResponseStream())
+                Dim latestversion As String = reader1.ReadToEnd()
+                Dim installedversion As String = Application.ProductVersion
+                reader1.Close()
+
+                ' The file's text is shown as is, including any trailing whitespace.
+                Main.version.Text = latestversion
+
+                If latestversion > installedversion Then
+
+                    If MsgBox("The newest version of Automatic Shutdown is already available. Do you want to update now?", MsgBoxStyle.YesNo, "Automatic Shutdown Updater") = vbYes Then
+
+                        Process.Start("http://downloads.example/p/automatic-shutdown.html")
+
+                    End If
+
+
+                End If
+
+
+            Catch ex As Exception
+
+            End Try
+
+
+        End If
+
+    End Sub
+    ''' <summary>
+    ''' Manual check: unlike CheckForUpdates1, it confirms an up-to-date install and reports no
+    ''' network.
+    ''' </summary>
+    Sub CheckForUpdates2()
+
+        If My.Computer.Network.IsAvailable = True Then
+
+            Try
+                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/automaticshutdown_updater.txt")
+                Dim response As HttpWebResponse = request.GetResponse()
+                Dim reader1 As New StreamReader(response.GetResponseStream())
+                Dim latestversion As String = reader1.ReadToEnd()
+                Dim installedversion As String = Application.ProductVersion
+                reader1.Close()
+                Main.version.Text = latestversion
+                If latestversion > installedversion Then
+
+                    If MsgBox("The newest version of Automatic Shutdown is already available. Do you want to update now?", MsgBoxStyle.YesNo, "Automatic Shutdown Updater") = vbYes Then
+
+                        Process.Start("http://downloads.example/p/automatic-shutdown.html")
+
+                    End If
+
+                Else
+
+                    MsgBox("You already use the latest version of Automatic Shutdown now, thank you for keeping up-to-date!", MsgBoxStyle.Information, "Automatic Shutdown Updater")
+
+                End If
+
+
+            Catch ex As Exception
+
+            End Try
+
+        Else
+            MsgBox("Sorry! Your internet connection is unavailable. Please connect to the internet before checking for updates.", MsgBoxStyle.Critical, "Automatic Shutdown Updater")
+        End If
+
+    End Sub
+
+End Class
