@@ -197,10 +197,10 @@ Public Class setting
 
     ''' <summary>
     ''' Wired to Click, not CheckedChanged, so setting the other boxes' Checked here does not
-    ''' re-enter their handlers.
+    ''' re-enter their handlers. AutoCheck has already toggled the clicked box when Click is raised.
     ''' </summary>
     Private Sub main_check_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles main_check.Click
-        If main_check.Checked = False Then
+        If main_check.Checked = True Then
             main_check.Checked = True
 
             gamer_check.Checked = False
@@ -215,7 +215,7 @@ Public Class setting
     End Sub
 
     Private Sub gamer_check_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gamer_check.Click
-        If gamer_check.Checked = False Then
+        If gamer_check.Checked = True Then
             gamer_check.Checked = True
 
             main_check.Checked = False
@@ -232,7 +232,7 @@ Public Class setting
     End Sub
 
     Private Sub normal_check_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles normal_check.Click
-        If normal_check.Checked = False Then
+        If normal_check.Checked = True Then
             normal_check.Checked = True
             main_check.Checked = False
             gamer_check.Checked = False
@@ -247,7 +247,7 @@ Public Class setting
 
 
     Private Sub nuclear_check_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nuclear_check.Click
-        If nuclear_check.Checked = False Then
+        If nuclear_check.Checked = True Then
             nuclear_check.Checked = True
             main_check.Checked = False
             gamer_check.Checked = False
