@@ -38,7 +38,7 @@ Public Class updater
 
             ' Any error in the request or read is ignored, and the popup just closes.
             Try
-                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/automaticshutdown_updater.txt")
+                Dim request As HttpWebRequest = WebRequest.Create(My.Settings.update_url)
                 Dim response As HttpWebResponse = request.GetResponse()
                 Dim reader1 As New StreamReader(response.GetResponseStream())
                 Dim latestversion As String = reader1.ReadToEnd()
@@ -77,7 +77,7 @@ Public Class updater
         If My.Computer.Network.IsAvailable = True Then
 
             Try
-                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/automaticshutdown_updater.txt")
+                Dim request As HttpWebRequest = WebRequest.Create(My.Settings.update_url)
                 Dim response As HttpWebResponse = request.GetResponse()
                 Dim reader1 As New StreamReader(response.GetResponseStream())
                 Dim latestversion As String = reader1.ReadToEnd()

@@ -115,6 +115,18 @@ Namespace My
                 Me("auto_update") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://updates.example/automaticshutdown_updater.txt")>  _
+        Public Property update_url() As String
+            Get
+                Return CType(Me("update_url"),String)
+            End Get
+            Set
+                Me("update_url") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
