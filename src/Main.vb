@@ -101,10 +101,12 @@ Public Class Main
                         ' Shell style 2 runs the command minimized, and Wait False returns at
                         ' once. shutdown -t takes seconds.
                         Shell("shutdown -s -t " & time, 2, False)
-                        Me.Hide()
+                        ' Posted, as a Hide made during Load is undone when the startup form is
+                        ' first displayed.
+                        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
                     ElseIf action = "logoff" Then
                         Shell("shutdown -s -t " & time, 2, False)
-                        Me.Hide()
+                        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
                         counter.Interval = time
                         counter.Start()
                     End If
