@@ -1,0 +1,35 @@
+''' <summary>Job 5: cancelling an activated shutdown, by the Deactivate button or by Alt+L.</summary>
+Public Class CancelTests
+
+    Private Shared Sub ActivateNormalShutdown(app As ProgramRun)
+        app.Ui(Sub() ProgramRun.Click(app.Forms.Main.normal_butt))
+        app.Ui(Sub() ProgramRun.Click(app.Forms.normal.activatebutt))
+        Assert.StartsWith("-s -t 3600", ProgramRun.Log(1).Single())
+        Assert.True(app.Ui(Function() app.Forms.NormalCancel.counter.Enabled))
+    End Sub
+
+    Private Shared Sub AssertCancelled(app As ProgramRun, message As String)
+        Assert.Equal("Activation has been cancelled", message)
+        Assert.Equal("-a: abort", ProgramRun.Log(2)(1))
+        ProgramRun.Wait(Function() Not app.Ui(Function() app.Forms.NormalCancel.counter.Enabled))
+        Assert.Equal("0:0:0", app.Ui(Function() app.Forms.NormalCancel.hrlab.Text & ":" & app.Forms.NormalCancel.minlab.Text & ":" & app.Forms.NormalCancel.seclab.Text))
+        Assert.True(app.Ui(Function() app.Forms.normal.Visible))
+        Assert.False(app.Ui(Function() app.Forms.NormalCancel.Visible))
+    End Sub
+
+    <Fact>
+    Sub DeactivateButtonCancels()
+        Using app As New ProgramRun()
+            ActivateNormalShutdown(app)
+            AssertCancelled(app, app.Answer(Sub() ProgramRun.Click(app.Forms.NormalCancel.deactivatebutt)))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub AltLHotkeyCancels()
+        Using app As New ProgramRun()
+            ActivateNormalShutdown(app)
+            AssertCancelled(app, app.Answer(Sub() Process.Start("xdotool", "key alt+l").WaitForExit()))
+        End Using
+    End Sub
+End Class
