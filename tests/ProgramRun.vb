@@ -34,7 +34,6 @@ Public NotInheritable Class ProgramRun
                     Failure = ex
                 End Try
             End Sub)
-        thread.Name = "ProgramRun"
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         ready.WaitOne()
