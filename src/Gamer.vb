@@ -110,12 +110,12 @@ Public Class Gamer
     End Sub
 
     Private Sub numbox_TextChanged(sender As Object, e As EventArgs) Handles numbox.TextChanged
-        ' An empty box becomes "0" so the Double conversion below has digits to read. Setting Text
-        ' raises this event again, and that pass finds "0".
+        ' An empty box becomes "0". Setting Text raises this event again, and that pass finds "0".
         If numbox.Text = "" Then
             numbox.Text = "0"
         End If
-        num = numbox.Text
+        ' Val reads pasted text that is not a number as 0.
+        num = Val(numbox.Text)
         ' Writing the parsed number back strips leading zeros, so "007" becomes "7".
         numbox.Text = num
     End Sub
@@ -176,6 +176,7 @@ Public Class Gamer
         Dim runKey As RegistryKey
         runKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         Call runKey.SetValue(Name, Path, Microsoft.Win32.RegistryValueKind.String)
+        runKey.Close()
     End Sub
     Sub active()
         If mode <> "" Then
@@ -253,6 +254,10 @@ Public Class Gamer
         time = time * 3600
         If choice = "" Then
             MsgBox("Please select Shutdown or Log Off", 48, "Message")
+        ElseIf time <= 0 Or time * 1000 > Integer.MaxValue Then
+            ' Timer.Interval is in milliseconds and must be a positive Integer, so time must be
+            ' above 0 and at most 596 hours (2,147,483,647 ms).
+            MsgBox("Please set from 1 to 596 hours", 48, "Message")
         ElseIf choice = "shutdown" Then
             ' Windows runs the shutdown itself after the given seconds. The counter below runs
             ' alongside it.
@@ -264,8 +269,6 @@ Public Class Gamer
             key()
 
             Me.Hide()
-            ' Timer.Interval is in milliseconds and must be a positive Integer, so time must be
-            ' above 0 and at most about 596 hours (2,147,483,647 ms).
             counter.Interval = time * 1000
             counter.Start()
         ElseIf choice = "logoff" Then

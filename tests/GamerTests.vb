@@ -21,6 +21,8 @@ Public Class GamerTests
             Assert.False(typed(ChrW(8)))
             app.Ui(Sub() gamer.numbox.Text = "")
             Assert.Equal("0", app.Ui(Function() gamer.numbox.Text))
+            app.Ui(Sub() gamer.numbox.Text = "abc")
+            Assert.Equal("0", app.Ui(Function() gamer.numbox.Text))
             app.Ui(Sub() ProgramRun.Click(gamer.backbutt))
             Assert.Equal("0", app.Ui(Function() gamer.numbox.Text))
             app.Ui(Sub() gamer.numbox.Text = "007")
@@ -64,11 +66,18 @@ Public Class GamerTests
     End Sub
 
     <Fact>
-    Sub ActivateWithNoChoiceAsksForOne()
+    Sub ActivateWithNoChoiceOrZeroHoursAsks()
         Using app = OpenGamer()
             app.Ui(Sub() ProgramRun.Click(app.Forms.Gamer.shutdownbutt))
             Assert.Equal("Please select Shutdown or Log Off", app.Answer(Sub() ProgramRun.Click(app.Forms.Gamer.activatebutt)))
             Assert.True(app.Ui(Function() app.Forms.Gamer.Visible))
+            app.Ui(Sub()
+                       ProgramRun.Click(app.Forms.Gamer.logoffbutt)
+                       ProgramRun.Click(app.Forms.Gamer.backbutt)
+                   End Sub)
+            Assert.Equal("Please set from 1 to 596 hours", app.Answer(Sub() ProgramRun.Click(app.Forms.Gamer.activatebutt)))
+            Assert.True(app.Ui(Function() app.Forms.Gamer.Visible))
+            Assert.False(File.Exists(ProgramRun.ShutdownLog))
         End Using
     End Sub
 End Class
