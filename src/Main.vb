@@ -105,9 +105,9 @@ Public Class Main
                         ' first displayed.
                         Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
                     ElseIf action = "logoff" Then
-                        Shell("shutdown -s -t " & time, 2, False)
                         Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
-                        counter.Interval = time
+                        ' time is in seconds; counter_Tick logs off once it has passed.
+                        counter.Interval = time * 1000
                         counter.Start()
                     End If
                 ElseIf startup = "non" Then
@@ -124,7 +124,8 @@ Public Class Main
                 nucleartime.Start()
             End If
         Catch ex As Exception
-
+            ' Releases the time file when its text did not convert.
+            If op4 IsNot Nothing Then op4.Close()
         End Try
 
         Try 'Language Control
@@ -237,6 +238,8 @@ Public Class Main
     Private Sub counter_Tick(sender As Object, e As EventArgs) Handles counter.Tick
         ' mode is set only from ASG2_mode.txt in Main_Load.
         If mode = "gamer" Then
+            ' /l logs off and /f forces open programs to close.
+            Shell("shutdown /l /f", 2, False)
             Gamer.Show()
         End If
         counter.Stop()

@@ -42,6 +42,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub HauntedGamerLogOffLogsOffOnceTheTimeHasPassed()
+        WriteRestore("gamer", "haunt", "logoff", "3")
+        Using app As New ProgramRun()
+            Dim loaded = DateTime.Now
+            Assert.Equal("/l /f: log off", ProgramRun.Log(1).Single())
+            Assert.True((DateTime.Now - loaded).TotalSeconds >= 1.5)
+            Assert.False(app.Ui(Function() app.Forms.Main.Visible))
+        End Using
+    End Sub
+
+    <Fact>
     Sub MainMenuModeChecksGamersMainMenuBox()
         WriteRestore("mainmenu", "non", "shutdown", "0")
         Using app As New ProgramRun()
