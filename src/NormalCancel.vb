@@ -135,12 +135,14 @@ Public Class NormalCancel
             End If
         End If
         'ALARM SETUP
+        ' 0:0:0 ends the countdown only while counter runs; a cancel stops it before zeroing the
+        ' labels.
         If state.Text = "nuclear" Then
             ' The alarm starts only when the count passes exactly 55 seconds, so a countdown
             ' started below that never plays it.
             If hrlab.Text = "0" And minlab.Text = "0" And seclab.Text = "55" Then
                 My.Computer.Audio.Play(My.Resources.NukeAlarm, AudioPlayMode.Background)
-            ElseIf hrlab.Text = "0" And minlab.Text = "0" And seclab.Text = "0" Then
+            ElseIf hrlab.Text = "0" And minlab.Text = "0" And seclab.Text = "0" And counter.Enabled Then
                 nuclear.Show()
                 counter.Stop()
                 Me.Close()
@@ -149,7 +151,7 @@ Public Class NormalCancel
             ' Same rule as above, at exactly 9 seconds.
             If hrlab.Text = "0" And minlab.Text = "0" And seclab.Text = "9" Then
                 My.Computer.Audio.Play(My.Resources.clockalarm, AudioPlayMode.Background)
-            ElseIf hrlab.Text = "0" And minlab.Text = "0" And seclab.Text = "0" Then
+            ElseIf hrlab.Text = "0" And minlab.Text = "0" And seclab.Text = "0" And counter.Enabled Then
                 If My.Settings.Action = "logoff" Then
                     Shell("shutdown /l /f", vbHide)
                 End If

@@ -26,6 +26,21 @@ Public Class CancelTests
     End Sub
 
     <Fact>
+    Sub CancellingALogOffCountdownDoesNotLogOff()
+        Using app As New ProgramRun()
+            app.Ui(Sub()
+                       ProgramRun.Click(app.Forms.Main.normal_butt)
+                       ProgramRun.Click(app.Forms.normal.logoffbutt)
+                       ProgramRun.Click(app.Forms.normal.activatebutt)
+                   End Sub)
+            ProgramRun.Wait(Function() app.Ui(Function() app.Forms.NormalCancel.seclab.Text = "59"))
+            Assert.Equal("Activation has been cancelled", app.Answer(Sub() ProgramRun.Click(app.Forms.NormalCancel.deactivatebutt)))
+            Threading.Thread.Sleep(500)
+            Assert.Equal({"-a: abort"}, ProgramRun.Log(1))
+        End Using
+    End Sub
+
+    <Fact>
     Sub AltLHotkeyCancels()
         Using app As New ProgramRun()
             ActivateNormalShutdown(app)
