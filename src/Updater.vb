@@ -48,7 +48,8 @@ Public Class updater
                 ' The file's text is shown as is, including any trailing whitespace.
                 Main.version.Text = latestversion
 
-                If latestversion > installedversion Then
+                ' Compared as versions, part by part, so 2.10 is newer than 2.9.
+                If New Version(latestversion.Trim()) > New Version(installedversion) Then
 
                     If MsgBox("The newest version of Automatic Shutdown is already available. Do you want to update now?", MsgBoxStyle.YesNo, "Automatic Shutdown Updater") = vbYes Then
 
@@ -70,7 +71,7 @@ Public Class updater
     End Sub
     ''' <summary>
     ''' Manual check: unlike CheckForUpdates1, it confirms an up-to-date install and reports no
-    ''' network.
+    ''' network or a failed check.
     ''' </summary>
     Sub CheckForUpdates2()
 
@@ -84,7 +85,7 @@ Public Class updater
                 Dim installedversion As String = Application.ProductVersion
                 reader1.Close()
                 Main.version.Text = latestversion
-                If latestversion > installedversion Then
+                If New Version(latestversion.Trim()) > New Version(installedversion) Then
 
                     If MsgBox("The newest version of Automatic Shutdown is already available. Do you want to update now?", MsgBoxStyle.YesNo, "Automatic Shutdown Updater") = vbYes Then
 
@@ -100,7 +101,7 @@ Public Class updater
 
 
             Catch ex As Exception
-
+                MsgBox("Sorry! Automatic Shutdown could not check for updates: " & ex.Message, MsgBoxStyle.Critical, "Automatic Shutdown Updater")
             End Try
 
         Else

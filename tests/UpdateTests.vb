@@ -38,18 +38,21 @@ Public Class UpdateTests
 
     <Fact>
     Sub AutomaticCheckAtStartShowsANewerVersionAndOffersIt()
-        Using listener = Serve("99.0.0.0")
+        ' A newer minor part of two digits, e.g. 2.16 against 2.6.
+        Dim installed = GetType(Automatic_Shutdown_N.Main).Assembly.GetName().Version
+        Dim newer = installed.Major & "." & (installed.Minor + 10)
+        Using listener = Serve(newer)
             Using app As New ProgramRun(autoUpdate:=True)
                 Assert.Equal("The newest version of Automatic Shutdown is already available. Do you want to update now?", app.Answer(Sub()
                                                                                                                                         End Sub, DialogResult.No))
-                Assert.Equal("99.0.0.0", app.Ui(Function() app.Forms.Main.version.Text))
+                Assert.Equal(newer, app.Ui(Function() app.Forms.Main.version.Text))
             End Using
         End Using
     End Sub
 
     <Fact>
     Sub ForcedCheckSaysSoWhenTheServedVersionIsInstalled()
-        Using listener = Serve(Application.ProductVersion)
+        Using listener = Serve(GetType(Automatic_Shutdown_N.Main).Assembly.GetName().Version.ToString() & vbLf)
             Using app As New ProgramRun()
                 Assert.Equal("You already use the latest version of Automatic Shutdown now, thank you for keeping up-to-date!", app.Answer(Sub() ProgramRun.Follow(app.Forms.Main.updatelink)))
             End Using
@@ -57,11 +60,11 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Sub ForcedCheckWithNoServerClosesWithoutAMessage()
+    Sub ForcedCheckWithNoServerSaysItCouldNotCheck()
         Automatic_Shutdown_N.My.MySettings.Default.update_url = FreeAddress() & "automaticshutdown_updater.txt"
         Using app As New ProgramRun()
             app.Ui(Sub() ProgramRun.Follow(app.Forms.Main.settinglink))
-            Assert.Null(app.Answer(Sub() ProgramRun.Click(app.Forms.setting.updatebutt)))
+            Assert.StartsWith("Sorry! Automatic Shutdown could not check for updates: ", app.Answer(Sub() ProgramRun.Click(app.Forms.setting.updatebutt)))
             Assert.False(app.Ui(Function() app.Forms.updater.Visible))
         End Using
     End Sub
