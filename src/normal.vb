@@ -174,11 +174,14 @@ Public Class normal
 
     Private Sub activatelab_Click(sender As Object, e As EventArgs) Handles activatelab.Click, activatebutt.Click
         Dim mi, times As Double
+        If Not IsNumeric(hrbox.Text) Or Not IsNumeric(minbox.Text) Then
+            MsgBox("Please enter the hours and minutes as numbers", 48, "Message")
+            Exit Sub
+        End If
         mi = minbox.Text
         mi = mi * 60
         ' Total delay in seconds. For example, 1 hr and 30 min gives 3600 + 1800 = 5400. The box
-        ' text is converted implicitly, so non-numeric text throws here before any mode is
-        ' checked.
+        ' text is converted implicitly; the check above keeps non-numeric text out.
         times = hrbox.Text * 3600 + mi
         If mode = "" Then
             MsgBox("Please select Shutdown or Log Off or Restart", 48, "Message")

@@ -45,14 +45,17 @@ Public Class nuclear
     End Sub
 
     Private Sub nukelab_Click(sender As Object, e As EventArgs) Handles nukemissile.Click, nukelab.Click
+        If Not IsNumeric(hrbox.Text) Or Not IsNumeric(minbox.Text) Then
+            MsgBox("Please enter the hours and minutes as numbers", 48, "Message")
+            Exit Sub
+        End If
         My.Computer.Audio.Play(My.Resources.missilealarm1, AudioPlayMode.Background)
         Me.Hide()
 
         normal.Con.Visible = True
 
         Dim minut As Double
-        ' Text is converted implicitly to Double, so non-numeric text in either box throws here,
-        ' after the form is already hidden.
+        ' Text is converted implicitly to Double; the check above keeps non-numeric text out.
         minut = minbox.Text * 60
 
 

@@ -51,8 +51,12 @@ Public Class NormalModeTests
     End Sub
 
     <Fact>
-    Sub ActivateWithNothingSelectedAsksForAChoice()
+    Sub ActivateWithNoNumberOrNothingSelectedAsks()
         Using app = OpenNormal()
+            app.Ui(Sub() app.Forms.normal.hrbox.Text = "")
+            Assert.Equal("Please enter the hours and minutes as numbers", app.Answer(Sub() ProgramRun.Click(app.Forms.normal.activatebutt)))
+            Assert.True(app.Ui(Function() app.Forms.normal.Visible))
+            app.Ui(Sub() app.Forms.normal.hrbox.Text = "1")
             app.Ui(Sub() ProgramRun.Click(app.Forms.normal.shutdownbutt))
             Assert.Equal("Please select Shutdown or Log Off or Restart", app.Answer(Sub() ProgramRun.Click(app.Forms.normal.activatebutt)))
             Assert.True(app.Ui(Function() app.Forms.normal.Visible))

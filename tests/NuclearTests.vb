@@ -9,6 +9,10 @@ Public Class NuclearTests
             Assert.False(app.Ui(Function() app.Forms.nuclear.nukemissile.Enabled))
             ProgramRun.Wait(Function() app.Ui(Function() app.Forms.nuclear.nukemissile.Enabled))
             Assert.Equal(0, app.Ui(Function() app.Forms.nuclear.nukesilo.Height))
+            app.Ui(Sub() app.Forms.nuclear.minbox.Text = "")
+            Assert.Equal("Please enter the hours and minutes as numbers", app.Answer(Sub() ProgramRun.Click(app.Forms.nuclear.nukemissile)))
+            Assert.True(app.Ui(Function() app.Forms.nuclear.Visible))
+            Assert.False(File.Exists(ProgramRun.ShutdownLog))
             app.Ui(Sub()
                        app.Forms.nuclear.hrbox.Text = "0"
                        app.Forms.nuclear.minbox.Text = "2"
