@@ -22,12 +22,13 @@ Public Class setting
 
     ''' <summary>
     ''' OpenSubKey returns Nothing if the Run key is missing, and then this call throws
-    ''' NullReferenceException.
+    ''' NullReferenceException. The key is closed once the value is written.
     ''' </summary>
     Public Shared Sub setkey(ByVal Name As String, ByVal Path As String)
-        Microsoft.Win32.Registry.CurrentUser.OpenSubKey(
-            "Software\Microsoft\Windows\CurrentVersion\Run", True) _
-            .SetValue(Name, Path, Microsoft.Win32.RegistryValueKind.String)
+        Using runKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(
+            "Software\Microsoft\Windows\CurrentVersion\Run", True)
+            runKey.SetValue(Name, Path, Microsoft.Win32.RegistryValueKind.String)
+        End Using
     End Sub
     ''' <summary>
     ''' Applies the chosen startup mode to the HKCU Run entry, resets time to "0" and Startup to
