@@ -4,20 +4,19 @@ Public Class Main
 
     Private loc As New Point
     Private cur As New Point(Cursor.Position)
-    Private op As StreamReader
-    Private op2 As StreamReader
-    Private op3 As StreamReader
-    Private op4 As StreamReader
-    Private op5 As StreamReader
-    Private op6 As StreamReader
+    Private modeReader As StreamReader
+    Private startupReader As StreamReader
+    Private actionReader As StreamReader
+    Private timeReader As StreamReader
+    Private langTypeReader As StreamReader
+    Private langPathReader As StreamReader
     Private mode As String
     Private startup As String
     Private action As String
     Private time As Double
     Private lang As String
-    Private mfe As FileStream
-    Private mse As StreamReader
-    Private see As System.Text.Encoding
+    Private langStream As FileStream
+    Private langReader As StreamReader
 
     Public Declare Function RegisterHotKey Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal id As Integer, ByVal fsModifiers As Integer, ByVal vk As Integer) As Integer
     Public Declare Function UnregisterHotKey Lib "User32.dll" (ByVal hwnd As IntPtr, ByVal id As Integer) As Integer
@@ -30,7 +29,7 @@ Public Class Main
     ''' <summary>
     ''' WM_HOTKEY, posted to this window when the registered key combination is pressed.
     ''' </summary>
-    Public Const _HOTKEY As Integer = &H312
+    Public Const WM_HOTKEY As Integer = &H312
 
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
@@ -75,18 +74,18 @@ Public Class Main
         ' does not convert to Double, throws and skips the rest of this block, leaving the values
         ' already read in place.
         Try 'Load Shutdown
-            op = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_mode.txt")
-            mode = op.ReadToEnd
-            op.Close()
-            op2 = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_startup.txt")
-            startup = op2.ReadToEnd
-            op2.Close()
-            op3 = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_action.txt")
-            action = op3.ReadToEnd
-            op3.Close()
-            op4 = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_time.txt")
-            time = op4.ReadToEnd
-            op4.Close()
+            modeReader = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_mode.txt")
+            mode = modeReader.ReadToEnd
+            modeReader.Close()
+            startupReader = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_startup.txt")
+            startup = startupReader.ReadToEnd
+            startupReader.Close()
+            actionReader = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_action.txt")
+            action = actionReader.ReadToEnd
+            actionReader.Close()
+            timeReader = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_time.txt")
+            time = timeReader.ReadToEnd
+            timeReader.Close()
             ' "non", an empty file or any unknown value leaves the menu shown with no mode
             ' restored.
             If mode = "non" Then
@@ -98,9 +97,9 @@ Public Class Main
                     Gamer.mainmenucheckbox.Checked = False
                     Gamer.thismodecheckbox.Checked = False
                     If action = "shutdown" Then
-                        ' Shell style 2 runs the command minimized, and Wait False returns at
+                        ' MinimizedFocus runs the command minimized, and Wait False returns at
                         ' once. shutdown -t takes seconds.
-                        Shell("shutdown -s -t " & time, 2, False)
+                        Shell("shutdown -s -t " & time, AppWinStyle.MinimizedFocus, False)
                         ' Posted, as a Hide made during Load is undone when the startup form is
                         ' first displayed.
                         Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
@@ -125,15 +124,15 @@ Public Class Main
             End If
         Catch ex As Exception
             ' Releases the time file when its text did not convert.
-            If op4 IsNot Nothing Then op4.Close()
+            If timeReader IsNot Nothing Then timeReader.Close()
         End Try
 
         Try 'Language Control
-            op5 = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_langtype.txt")
+            langTypeReader = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_langtype.txt")
             ' Overwrites the saved setting whenever the temp file exists; otherwise the previous
             ' setting is kept.
-            My.Settings.lang = op5.ReadToEnd
-            op5.Close()
+            My.Settings.lang = langTypeReader.ReadToEnd
+            langTypeReader.Close()
         Catch ex As Exception
             'no code exist
         End Try
@@ -143,22 +142,21 @@ Public Class Main
         If My.Settings.lang = "English" Then
         Else
             Try 'Language Control
-                op6 = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_lang.txt")
-                lang = op6.ReadToEnd
-                op6.Close()
+                langPathReader = File.OpenText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_lang.txt")
+                lang = langPathReader.ReadToEnd
+                langPathReader.Close()
             Catch ex As Exception
                 'no code exist
             End Try
             Try 'Language Control
                 ' Encoding.Default is the system ANSI code page, so language files must be saved
                 ' in it.
-                see = System.Text.Encoding.Default
                 ' If ASG2_lang.txt was missing, lang is Nothing, this throws and langbox stays
                 ' empty.
-                mfe = New FileStream(lang, FileMode.Open, FileAccess.Read)
-                mse = New StreamReader(mfe, see)
-                langbox.Text = mse.ReadToEnd
-                mse.Close()
+                langStream = New FileStream(lang, FileMode.Open, FileAccess.Read)
+                langReader = New StreamReader(langStream, System.Text.Encoding.Default)
+                langbox.Text = langReader.ReadToEnd
+                langReader.Close()
             Catch ex As Exception
                 'no code exist
             End Try
@@ -239,7 +237,7 @@ Public Class Main
         ' mode is set only from ASG2_mode.txt in Main_Load.
         If mode = "gamer" Then
             ' /l logs off and /f forces open programs to close.
-            Shell("shutdown /l /f", 2, False)
+            Shell("shutdown /l /f", AppWinStyle.MinimizedFocus, False)
             Gamer.Show()
         End If
         counter.Stop()
@@ -357,13 +355,11 @@ Public Class Main
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Try
-            If m.Msg = _HOTKEY Then
-                Dim id As IntPtr = m.WParam
-                Dim idstr As String = id.ToString
+            If m.Msg = WM_HOTKEY Then
                 ' Id 1 is the one registered in Main_Load. "shutdown -a" aborts a pending
                 ' shutdown, then the form named in NormalCancel.state is shown again.
-                If idstr = "1" Then
-                    Shell("shutdown -a", 2, False)
+                If m.WParam.ToString = "1" Then
+                    Shell("shutdown -a", AppWinStyle.MinimizedFocus, False)
                     MsgBox("Activation has been cancelled", MsgBoxStyle.Information, "Message")
                     If NormalCancel.state.Text = "non" Then
                         Me.Show()
