@@ -167,7 +167,7 @@ Public Class Gamer
     Private Sub logoffbutt_MouseLeave(sender As Object, e As EventArgs) Handles logoffbutt.MouseLeave
         logoffbutt.BackColor = Color.FromArgb(32, 32, 32)
     End Sub
-    Dim wt As System.IO.StreamWriter, wt2 As System.IO.StreamWriter, wt3 As System.IO.StreamWriter, wt4 As System.IO.StreamWriter
+    Dim modeWriter As System.IO.StreamWriter, startupWriter As System.IO.StreamWriter, actionWriter As System.IO.StreamWriter, timeWriter As System.IO.StreamWriter
     ''' <summary>
     ''' Writes a per-user Run value, so Windows launches Path at logon. An existing value with the
     ''' same name is overwritten.
@@ -232,21 +232,21 @@ Public Class Gamer
         Catch ex As Exception
         End Try
 
-        wt = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_mode.txt")
-        wt.Write(My.Settings.Mode)
-        wt.Close()
+        modeWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_mode.txt")
+        modeWriter.Write(My.Settings.Mode)
+        modeWriter.Close()
 
-        wt2 = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_startup.txt")
-        wt2.Write(My.Settings.Startup)
-        wt2.Close()
+        startupWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_startup.txt")
+        startupWriter.Write(My.Settings.Startup)
+        startupWriter.Close()
 
-        wt3 = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_action.txt")
-        wt3.Write(My.Settings.Action)
-        wt3.Close()
+        actionWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_action.txt")
+        actionWriter.Write(My.Settings.Action)
+        actionWriter.Close()
 
-        wt4 = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_time.txt")
-        wt4.Write(My.Settings.time)
-        wt4.Close()
+        timeWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_time.txt")
+        timeWriter.Write(My.Settings.time)
+        timeWriter.Close()
     End Sub
     Private Sub activatebutt_Click(sender As Object, e As EventArgs) Handles activatebutt.Click, activatelab.Click
         ' Hours to seconds, e.g. 1.5 becomes 5400.

@@ -4,12 +4,10 @@ Public Class setting
     Dim loc As New Point
     Dim cur As New Point(Cursor.Position)
     Dim mode As String
-    Dim wt As StreamWriter
-    Dim wt2 As StreamWriter
-    Dim wt3 As StreamWriter
-    Dim wt4 As StreamWriter
-    Dim wt5 As StreamWriter
-    Dim wt6 As StreamWriter
+    Dim modeWriter As StreamWriter
+    Dim startupWriter As StreamWriter
+    Dim actionWriter As StreamWriter
+    Dim timeWriter As StreamWriter
     Sub changeall()
 
     End Sub
@@ -86,19 +84,19 @@ Public Class setting
         Catch ex As Exception
 
         End Try
-        wt = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_mode.txt")
-        wt.Write(My.Settings.Mode)
-        wt.Close()
-        wt2 = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_startup.txt")
-        wt2.Write(My.Settings.Startup)
-        wt2.Close()
+        modeWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_mode.txt")
+        modeWriter.Write(My.Settings.Mode)
+        modeWriter.Close()
+        startupWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_startup.txt")
+        startupWriter.Write(My.Settings.Startup)
+        startupWriter.Close()
         ' Action is not changed here; its current setting is copied as is.
-        wt3 = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_action.txt")
-        wt3.Write(My.Settings.Action)
-        wt3.Close()
-        wt4 = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_time.txt")
-        wt4.Write(My.Settings.time)
-        wt4.Close()
+        actionWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_action.txt")
+        actionWriter.Write(My.Settings.Action)
+        actionWriter.Close()
+        timeWriter = File.AppendText(My.Computer.FileSystem.SpecialDirectories.Temp & "\ASG2_time.txt")
+        timeWriter.Write(My.Settings.time)
+        timeWriter.Close()
     End Sub
 
 
@@ -261,11 +259,6 @@ Public Class setting
         End If
     End Sub
 
-    Dim import2 As New OpenFileDialog
-    Dim file2 As String = Nothing
-    Dim mfe As FileStream
-    Dim mse As StreamReader
-    Dim see As System.Text.Encoding
     ''' <summary>
     ''' Saved right away, so the choice persists even if the form is closed without other changes.
     ''' </summary>
