@@ -253,11 +253,11 @@ Public Class Gamer
         Dim time As Double = numbox.Text
         time = time * 3600
         If choice = "" Then
-            MsgBox("Please select Shutdown or Log Off", 48, "Message")
+            MsgBox("Please select Shutdown or Log Off", MsgBoxStyle.Exclamation, "Message")
         ElseIf time <= 0 Or time * 1000 > Integer.MaxValue Then
             ' Timer.Interval is in milliseconds and must be a positive Integer, so time must be
             ' above 0 and at most 596 hours (2,147,483,647 ms).
-            MsgBox("Please set from 1 to 596 hours", 48, "Message")
+            MsgBox("Please set from 1 to 596 hours", MsgBoxStyle.Exclamation, "Message")
         ElseIf choice = "shutdown" Then
             ' Windows runs the shutdown itself after the given seconds. The counter below runs
             ' alongside it.

@@ -175,7 +175,7 @@ Public Class normal
     Private Sub activatelab_Click(sender As Object, e As EventArgs) Handles activatelab.Click, activatebutt.Click
         Dim mi, times As Double
         If Not IsNumeric(hrbox.Text) Or Not IsNumeric(minbox.Text) Then
-            MsgBox("Please enter the hours and minutes as numbers", 48, "Message")
+            MsgBox("Please enter the hours and minutes as numbers", MsgBoxStyle.Exclamation, "Message")
             Exit Sub
         End If
         mi = minbox.Text
@@ -184,7 +184,7 @@ Public Class normal
         ' text is converted implicitly; the check above keeps non-numeric text out.
         times = hrbox.Text * 3600 + mi
         If mode = "" Then
-            MsgBox("Please select Shutdown or Log Off or Restart", 48, "Message")
+            MsgBox("Please select Shutdown or Log Off or Restart", MsgBoxStyle.Exclamation, "Message")
         ElseIf mode = "shutdown" Then
             ' Windows shutdown: -s powers off and -t is the delay in seconds, taken from times.
             ' The restart branch uses -r instead.

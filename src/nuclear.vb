@@ -46,7 +46,7 @@ Public Class nuclear
 
     Private Sub nukelab_Click(sender As Object, e As EventArgs) Handles nukemissile.Click, nukelab.Click
         If Not IsNumeric(hrbox.Text) Or Not IsNumeric(minbox.Text) Then
-            MsgBox("Please enter the hours and minutes as numbers", 48, "Message")
+            MsgBox("Please enter the hours and minutes as numbers", MsgBoxStyle.Exclamation, "Message")
             Exit Sub
         End If
         My.Computer.Audio.Play(My.Resources.missilealarm1, AudioPlayMode.Background)
