@@ -15,14 +15,14 @@ Public Class updater
         ' other text runs no check and leaves the popup open.
         If trigger.Text = "auto" Then
 
-            CheckForUpdates1()
+            AutoCheckForUpdates()
 
             Me.Close()
 
             'start the check for the updates
         ElseIf trigger.Text = "forced" Then
 
-            CheckForUpdates2()
+            ForcedCheckForUpdates()
 
             Me.Close()
 
@@ -32,7 +32,7 @@ Public Class updater
     ''' <summary>
     ''' Silent check: it reports nothing when offline or up to date.
     ''' </summary>
-    Sub CheckForUpdates1()
+    Sub AutoCheckForUpdates()
 
         If My.Computer.Network.IsAvailable = True Then
 
@@ -40,10 +40,10 @@ Public Class updater
             Try
                 Dim request As HttpWebRequest = WebRequest.Create(My.Settings.update_url)
                 Dim response As HttpWebResponse = request.GetResponse()
-                Dim reader1 As New StreamReader(response.GetResponseStream())
-                Dim latestversion As String = reader1.ReadToEnd()
+                Dim reader As New StreamReader(response.GetResponseStream())
+                Dim latestversion As String = reader.ReadToEnd()
                 Dim installedversion As String = Application.ProductVersion
-                reader1.Close()
+                reader.Close()
 
                 ' The file's text is shown as is, including any trailing whitespace.
                 Main.version.Text = latestversion
@@ -70,20 +70,20 @@ Public Class updater
 
     End Sub
     ''' <summary>
-    ''' Manual check: unlike CheckForUpdates1, it confirms an up-to-date install and reports no
-    ''' network or a failed check.
+    ''' Manual check: unlike AutoCheckForUpdates, it confirms an up-to-date install and reports
+    ''' no network or a failed check.
     ''' </summary>
-    Sub CheckForUpdates2()
+    Sub ForcedCheckForUpdates()
 
         If My.Computer.Network.IsAvailable = True Then
 
             Try
                 Dim request As HttpWebRequest = WebRequest.Create(My.Settings.update_url)
                 Dim response As HttpWebResponse = request.GetResponse()
-                Dim reader1 As New StreamReader(response.GetResponseStream())
-                Dim latestversion As String = reader1.ReadToEnd()
+                Dim reader As New StreamReader(response.GetResponseStream())
+                Dim latestversion As String = reader.ReadToEnd()
                 Dim installedversion As String = Application.ProductVersion
-                reader1.Close()
+                reader.Close()
                 Main.version.Text = latestversion
                 If New Version(latestversion.Trim()) > New Version(installedversion) Then
 
