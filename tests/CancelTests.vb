@@ -1,4 +1,4 @@
-''' <summary>Job 5: cancelling an activated shutdown, by the Deactivate button or by Alt+L.</summary>
+''' <summary>Cancelling an activated shutdown, by the Deactivate button or by Alt+L.</summary>
 Public Class CancelTests
 
     Private Shared Sub ActivateNormalShutdown(app As ProgramRun)

@@ -1,4 +1,4 @@
-''' <summary>Job 4: the countdown window (NormalCancel).</summary>
+''' <summary>The countdown window (NormalCancel).</summary>
 Public Class CountdownTests
 
     Private Shared Function Activate(app As ProgramRun, mode As String, hours As String, minutes As String) As DateTime

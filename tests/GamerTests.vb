@@ -1,4 +1,4 @@
-''' <summary>Job 7: Gamer Terminator mode.</summary>
+''' <summary>Gamer Terminator mode.</summary>
 Public Class GamerTests
 
     Private Shared Function OpenGamer() As ProgramRun

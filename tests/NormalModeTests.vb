@@ -1,4 +1,4 @@
-''' <summary>Job 3: Normal mode.</summary>
+''' <summary>Normal mode.</summary>
 Public Class NormalModeTests
 
     Private Shared Function OpenNormal() As ProgramRun

@@ -1,4 +1,4 @@
-''' <summary>Job 6: Nuclear mode, and the countdown's end in it (job 4).</summary>
+''' <summary>Nuclear mode, and the countdown's end in it.</summary>
 Public Class NuclearTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Job 8: the Settings window.</summary>
+''' <summary>The Settings window.</summary>
 Public Class SettingsTests
 
     Private Shared Function OpenSettings(Optional autoUpdate As Boolean = False) As ProgramRun

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Job 1: the start. Job 2: what Main_Load restores from the temp folder.</summary>
+''' <summary>The start, and what Main_Load restores from the temp folder.</summary>
 Public Class StartTests
 
     <Fact>

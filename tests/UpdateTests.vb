@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 
-''' <summary>Job 9: the update check, against a listener of the test's own on 127.0.0.1.</summary>
+''' <summary>The update check, against a listener of the test's own on 127.0.0.1.</summary>
 Public Class UpdateTests
 
     Private Shared Function FreeAddress() As String

@@ -1,4 +1,4 @@
-''' <summary>Job 10: the windows, their buttons, Main's menu and the Credit window.</summary>
+''' <summary>The windows, their buttons, Main's menu and the Credit window.</summary>
 Public Class WindowsTests
 
     <Theory>
