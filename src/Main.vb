@@ -149,11 +149,11 @@ Public Class Main
                 'no code exist
             End Try
             Try 'Language Control
-                ' Encoding.Default is the system ANSI code page, so language files must be saved
-                ' in it.
                 ' If ASG2_lang.txt was missing, lang is Nothing, this throws and langbox stays
                 ' empty.
                 langStream = New FileStream(lang, FileMode.Open, FileAccess.Read)
+                ' Encoding.Default is the system ANSI code page, so language files must be saved
+                ' in it.
                 langReader = New StreamReader(langStream, System.Text.Encoding.Default)
                 langbox.Text = langReader.ReadToEnd
                 langReader.Close()
