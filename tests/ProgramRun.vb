@@ -47,12 +47,18 @@ Public NotInheritable Class ProgramRun
         End Get
     End Property
 
+    ''' <summary>Runs f on the UI thread; a thread that gives no answer in a minute fails the test.</summary>
     Public Function Ui(Of T)(f As Func(Of T)) As T
-        Return CType(marshal.Invoke(f), T)
+        Dim running = marshal.BeginInvoke(f)
+        If Not running.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("The program's thread did not answer.", Failure)
+        Return CType(marshal.EndInvoke(running), T)
     End Function
 
     Public Sub Ui(a As Action)
-        marshal.Invoke(a)
+        Ui(Function()
+               a()
+               Return Nothing
+           End Function)
     End Sub
 
     ''' <summary>Waits up to 20 s for a condition, polled from the test thread.</summary>
@@ -125,6 +131,9 @@ Public NotInheritable Class ProgramRun
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         If thread.IsAlive Then
+            ' A dialog closed from a timer ends its modal loop at the next message; disposed before
+            ' that, Mono's loop would wait for a quit message that never comes.
+            Wait(Function() Ui(Function() Not System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal)))
             Ui(Sub()
                    For Each f In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Where(Function(o) Not o.InvokeRequired AndAlso o IsNot Forms.Main).ToArray()
                        f.Dispose()
