@@ -202,6 +202,7 @@ Public Class Main
 
     Private Sub Gamer_butt_Click(sender As Object, e As EventArgs) Handles Gamer_butt.Click
         Gamer.Show()
+        NormalCancel.state.Text = "gamer"
         Me.Hide()
     End Sub
 
@@ -372,6 +373,9 @@ Public Class Main
                         My.Computer.Audio.Stop()
                     End If
                     NormalCancel.counter.Stop()
+                    ' Gamer's timers: a haunted log-off's here, an activation's in Gamer.
+                    counter.Stop()
+                    Gamer.counter.Stop()
                     NormalCancel.hrlab.Text = "0"
                     NormalCancel.minlab.Text = "0"
                     NormalCancel.seclab.Text = "0"
