@@ -47,4 +47,20 @@ Public Class CancelTests
             AssertCancelled(app, app.Answer(Sub() Process.Start("xdotool", "key alt+l").WaitForExit()))
         End Using
     End Sub
+
+    <Fact>
+    Sub AltLHotkeyCancelsGamerAndShowsItAgain()
+        Using app As New ProgramRun()
+            app.Ui(Sub()
+                       ProgramRun.Click(app.Forms.Main.normal_butt)
+                       ProgramRun.Click(app.Forms.normal.menubutt)
+                       ProgramRun.Click(app.Forms.Main.Gamer_butt)
+                       ProgramRun.Click(app.Forms.Gamer.activatebutt)
+                   End Sub)
+            Assert.True(app.Ui(Function() app.Forms.Gamer.counter.Enabled))
+            Assert.Equal("Activation has been cancelled", app.Answer(Sub() Process.Start("xdotool", "key alt+l").WaitForExit()))
+            Assert.True(app.Ui(Function() app.Forms.Gamer.Visible And Not app.Forms.Gamer.counter.Enabled))
+            Assert.False(app.Ui(Function() app.Forms.normal.Visible))
+        End Using
+    End Sub
 End Class

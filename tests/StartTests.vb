@@ -53,6 +53,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub HauntedGamerLogOffCancelledWithTheHotkeyDoesNotLogOff()
+        WriteRestore("gamer", "haunt", "logoff", "5")
+        Using app As New ProgramRun()
+            ProgramRun.Wait(Function() app.Ui(Function() app.Forms.Main.counter.Enabled))
+            Assert.Equal("Activation has been cancelled", app.Answer(Sub() Process.Start("xdotool", "key alt+l").WaitForExit()))
+            Threading.Thread.Sleep(5000)
+            Assert.Equal({"-a: abort"}, ProgramRun.Log(1))
+        End Using
+    End Sub
+
+    <Fact>
     Sub MainMenuModeChecksGamersMainMenuBox()
         WriteRestore("mainmenu", "non", "shutdown", "0")
         Using app As New ProgramRun()
