@@ -59,7 +59,7 @@ Public Class CancelTests
                    End Sub)
             Assert.True(app.Ui(Function() app.Forms.Gamer.counter.Enabled))
             Assert.Equal("Activation has been cancelled", app.Answer(Sub() Process.Start("xdotool", "key alt+l").WaitForExit()))
-            Assert.True(app.Ui(Function() app.Forms.Gamer.Visible And Not app.Forms.Gamer.counter.Enabled))
+            ProgramRun.Wait(Function() app.Ui(Function() app.Forms.Gamer.Visible And Not app.Forms.Gamer.counter.Enabled))
             Assert.False(app.Ui(Function() app.Forms.normal.Visible))
         End Using
     End Sub

@@ -58,6 +58,7 @@ Public Class StartTests
         Using app As New ProgramRun()
             ProgramRun.Wait(Function() app.Ui(Function() app.Forms.Main.counter.Enabled))
             Assert.Equal("Activation has been cancelled", app.Answer(Sub() Process.Start("xdotool", "key alt+l").WaitForExit()))
+            ProgramRun.Wait(Function() Not app.Ui(Function() app.Forms.Main.counter.Enabled))
             Threading.Thread.Sleep(5000)
             Assert.Equal({"-a: abort"}, ProgramRun.Log(1))
         End Using
